@@ -22,7 +22,7 @@ Public Class ResizeForm
 
 		Graphics.DrawLine(BorderPen, 0, PanelButtons.Location.Y - 1, Width, PanelButtons.Location.Y - 1)
 
-		Graphics.Dispose()
+		BorderPen.Dispose()
 	End Sub
 
 	Private Sub NumericSize_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericWidth.ValueChanged, NumericHeight.ValueChanged
