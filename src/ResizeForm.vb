@@ -17,10 +17,9 @@ Public Class ResizeForm
 	End Sub
 
 	Private Sub ResizeForm_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
-		Dim Graphics As Drawing.Graphics = e.Graphics
 		Dim BorderPen As New Pen(Color.FromKnownColor(KnownColor.ControlDark))
 
-		Graphics.DrawLine(BorderPen, 0, PanelButtons.Location.Y - 1, Width, PanelButtons.Location.Y - 1)
+		e.Graphics.DrawLine(BorderPen, 0, PanelButtons.Location.Y - 1, Width, PanelButtons.Location.Y - 1)
 
 		BorderPen.Dispose()
 	End Sub
