@@ -172,9 +172,7 @@ Friend Class CustomProfessionalColors
 
     Public Overrides ReadOnly Property SeparatorLight() As Color
         Get
-            ' The three-argument overload takes red, green and blue and makes the colour fully
-            ' opaque, so this is solid white.
-            Return Color.FromArgb(255, 255, 255)
+            Return Color.White
         End Get
     End Property
 
